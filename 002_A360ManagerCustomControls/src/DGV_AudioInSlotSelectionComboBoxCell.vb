@@ -115,13 +115,17 @@ Public Class DGV_AudioInSlotSelectionComboBoxCell
   End Function
 
 
-  <EditorBrowsable(ComponentModel.EditorBrowsableState.Advanced)> _
+  <EditorBrowsable(EditorBrowsableState.Advanced)> _
   Public Overrides Sub DetachEditingControl()
     ' The grid reuses its editing control across cells. Unhooking here keeps a later edit from
     ' calling back into this cell.
     RemoveHandler EditingBox.SlotSelected, AddressOf Me.EditingControlSlotIdChanged
     EditingBox.Cleanup()
     MyBase.DetachEditingControl()
+    ' Mono's base leaves the editing control on the grid, over the cell, where .NET's takes it off.
+    If EditingBox.Parent Is DataGridView Then
+      EditingBox.Visible = False
+    End If
   End Sub
 
   ' Sets the value of the editing control to the value of the cell
@@ -189,7 +193,7 @@ Public Class DGV_AudioInSlotSelectionComboBoxCell
 
     ' Painting is skipped only for the cell that is both current and hosting a live editing
     ' control, because the control covers it.
-    currentCellAndColAndRowEditingControl = currentCellPaintingEditingControl And Not dgvLocal.EditingControl Is Nothing
+    currentCellAndColAndRowEditingControl = currentCellPaintingEditingControl And dgvLocal.IsCurrentCellInEditMode
 
     'do not paint the cell that is hosting the editing control
     If Not currentCellAndColAndRowEditingControl AndAlso PartPainted(paintParts, _
@@ -344,7 +348,13 @@ Public Class DGV_AudioInSlotSelectionComboBoxCell
                                               ByVal singleHorizontalBorderAdded As Boolean, _
                                               ByVal isFirstDisplayedColumn As Boolean, _
                                               ByVal isFirstDisplayedRow As Boolean)
-    Dim editingPanelBounds As Rectangle = PositionEditingPanel(cellBounds, cellClip, cellStyle, singleVerticalBorderAdded, singleHorizontalBorderAdded, isFirstDisplayedColumn, isFirstDisplayedRow)
+    Dim editingPanelBounds As Rectangle
+    Try
+      editingPanelBounds = PositionEditingPanel(cellBounds, cellClip, cellStyle, singleVerticalBorderAdded, singleHorizontalBorderAdded, isFirstDisplayedColumn, isFirstDisplayedRow)
+    Catch ex As NotImplementedException
+      ' Mono has no editing panel: its grid hosts the editing control itself, at the cell's bounds.
+      editingPanelBounds = cellBounds
+    End Try
     editingPanelBounds = GetAdjustedEditingControlBounds(editingPanelBounds, cellStyle)
     ' The control is placed within the bounds the base editing panel returns.
     DataGridView.EditingControl.Location = New Point(editingPanelBounds.X, editingPanelBounds.Y)
@@ -378,7 +388,7 @@ Public Class DGV_AudioInSlotSelectionComboBoxCell
     ' Only a left click on an editable cell with no active editor starts editing.
     If e.Button = System.Windows.Forms.MouseButtons.Left AndAlso _
       Not Me.DataGridView.CurrentCell.ReadOnly AndAlso _
-      Me.DataGridView.EditingControl Is Nothing Then
+      Not Me.DataGridView.IsCurrentCellInEditMode Then
 
       Me.DataGridView.BeginEdit(True)
 

@@ -114,9 +114,13 @@ Public Class DGV_AudioInSlotSelectionComboBoxControl
       Return GetEditingControlFormattedValue(DataGridViewDataErrorContexts.Formatting)
     End Get
     Set(ByVal value As Object)
-      Me.Text = value.ToString()
-      ' Setting the formatted value commits it as well as displaying it.
-      CommitText()
+      ' Mono's BeginEdit hands back the text the control already shows. A commit ends the edit, so
+      ' only a new text is committed.
+      If Me.Text <> value.ToString() Then
+        Me.Text = value.ToString()
+        ' Setting the formatted value commits it as well as displaying it.
+        CommitText()
+      End If
     End Set
   End Property
 

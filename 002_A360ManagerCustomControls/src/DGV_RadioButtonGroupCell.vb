@@ -73,6 +73,8 @@ Public Class DGV_RadioButtonGroupCell
 #Region "Constructors"
     Public Sub New()
         MyBase.New()
+        ' Mono's base Paint reads the cell's own style, which is only created when Style is read.
+        Me.Style.ToString()
 
         ' Starts at 40x20; Paint enlarges it when a cell needs more room.
         If renderingBitmap Is Nothing Then

@@ -12,6 +12,7 @@ Public Class FlyOutButton
 
 #End Region
     Public Sub New()
+        InitializeComponent()
     End Sub
 
 End Class
