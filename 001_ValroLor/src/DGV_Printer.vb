@@ -154,7 +154,8 @@ Public Class DGV_Printer
                 Next
             Else
                 For RowIdx = 0 To CurrDGV.RowCount - 1
-                    theSize = g.MeasureString(CurrDGV.Item(ColIdx, RowIdx).EditedFormattedValue.ToString(), Me.dataFont)
+                    ' Column 1 is printed after a space, so it is measured with one.
+                    theSize = g.MeasureString(If(ColIdx = 1, " ", "") & CurrDGV.Item(ColIdx, RowIdx).EditedFormattedValue.ToString(), Me.dataFont)
                     If theSize.Width > colW Then colW = theSize.Width
                 Next
             End If

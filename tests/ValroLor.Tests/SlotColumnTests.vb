@@ -1,11 +1,21 @@
 Public Class SlotColumnTests
 
-    Private Shared Sub ClickRightEdge(ByVal grid As DataGridView, ByVal rowIndex As Integer)
-        Dim cell As DataGridViewCell = grid(0, rowIndex)
-        grid.CurrentCell = cell
-        Dim x As Integer = grid.GetCellDisplayRectangle(0, rowIndex, False).Width - 3
-        Raise(cell, "OnMouseClick", New DataGridViewCellMouseEventArgs(0, rowIndex, x, 5, New MouseEventArgs(MouseButtons.Left, 1, x, 5, 0)))
-        Pump()
+    <Fact>
+    Public Sub DeviceResourcesReachTheTemplateAndItsClonesAndOnlySlotCellsMayBeTheTemplate()
+        Dim column As New DGV_AudioInSlotSelectionComboBoxColumn
+        Dim resources As New DeviceResources
+        column.DeviceResources = resources
+        Assert.Same(resources, DirectCast(column.CellTemplate, DGV_AudioInSlotSelectionComboBoxCell).DeviceResources)
+        Dim grid As New DataGridView With {.AllowUserToAddRows = False}
+        grid.Columns.Add(column)
+        grid.Rows.Add("- -")
+        Assert.Same(resources, DirectCast(grid(0, 0), DGV_AudioInSlotSelectionComboBoxCell).DeviceResources)
+
+        Dim template As DataGridViewCell = column.CellTemplate
+        Assert.Throws(Of InvalidCastException)(Sub() column.CellTemplate = New DataGridViewTextBoxCell)
+        Assert.Same(template, column.CellTemplate)
+        column.CellTemplate = Nothing
+        Assert.Null(column.CellTemplate)
     End Sub
 
     <Fact>
@@ -17,7 +27,7 @@ Public Class SlotColumnTests
         grid.Rows.Add("- -")
         DirectCast(grid(0, 1), DGV_AudioInSlotSelectionComboBoxCell).ChannelIndex = 1
         Using form As Form = ShowOnForm(grid)
-            ClickRightEdge(grid, 1)
+            ClickCell(grid, 0, 1, -3)
             Dim popUp As AudioInSlotSelectionForm = OpenSlotForm()
             Assert.Equal(1, popUp.ChanIndex)
             Assert.Same(column.DeviceResources, popUp.DeviceResources)
@@ -30,7 +40,7 @@ Public Class SlotColumnTests
             Assert.Null(OpenSlotForm())
 
             ' A second cell is edited in turn, with the same editing control.
-            ClickRightEdge(grid, 0)
+            ClickCell(grid, 0, 0, -3)
             SlotButton(OpenSlotForm(), 0).PerformClick()
             Pump()
             Assert.Equal("1", grid(0, 0).Value)

@@ -34,6 +34,20 @@ Friend Module Ui
         Return form
     End Function
 
+    ''' <summary>
+    ''' Makes the cell current and clicks it x pixels from its left edge, or from its right edge
+    ''' where x is negative.
+    ''' </summary>
+    Friend Sub ClickCell(ByVal grid As DataGridView, ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal x As Integer)
+        Dim cell As DataGridViewCell = grid(columnIndex, rowIndex)
+        grid.CurrentCell = cell
+        If x < 0 Then
+            x += grid.GetCellDisplayRectangle(columnIndex, rowIndex, False).Width
+        End If
+        Raise(cell, "OnMouseClick", New DataGridViewCellMouseEventArgs(columnIndex, rowIndex, x, 5, New MouseEventArgs(MouseButtons.Left, 1, x, 5, 0)))
+        Pump()
+    End Sub
+
     Friend Function OpenSlotForm() As AudioInSlotSelectionForm
         Return Application.OpenForms.OfType(Of AudioInSlotSelectionForm)().SingleOrDefault()
     End Function
