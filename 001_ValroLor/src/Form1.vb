@@ -17,7 +17,8 @@ Public Class Form1
         ColumnSlot.DeviceResources = New DeviceResources
         For channel As Integer = 1 To 16
             Dim rowIndex As Integer = DataGridViewChannelTable.Rows.Add(channel, "", False, "- -")
-            DirectCast(DataGridViewChannelTable.Rows(rowIndex).Cells(ColumnSlot.Index), DGV_AudioInSlotSelectionComboBoxCell).ChannelIndex = rowIndex
+            ' The slot pop-up names channel N for index 2 * N - 1.
+            DirectCast(DataGridViewChannelTable.Rows(rowIndex).Cells(ColumnSlot.Index), DGV_AudioInSlotSelectionComboBoxCell).ChannelIndex = 2 * channel - 1
         Next
         For preset As Integer = 1 To 8
             DataGridViewPresetNames.Rows.Add(preset, "")

@@ -44,7 +44,7 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub EveryChannelRowCarriesItsIndexAndTheColumnsResourcesAndTakesAUsersPicks()
+    Public Sub EveryChannelRowCarriesTheColumnsResourcesAndItsSlotPopUpNamesItsChannel()
         Dim form As ValroLor.Form1 = ShowMainForm()
         Try
             Dim table As DataGridView = form.DataGridViewChannelTable
@@ -52,7 +52,6 @@ Public Class ProgramTests
             Assert.NotNull(form.ColumnSlot.DeviceResources)
             For row As Integer = 0 To 15
                 Dim cell As DGV_AudioInSlotSelectionComboBoxCell = DirectCast(table(form.ColumnSlot.Index, row), DGV_AudioInSlotSelectionComboBoxCell)
-                Assert.Equal(row, cell.ChannelIndex)
                 Assert.Same(form.ColumnSlot.DeviceResources, cell.DeviceResources)
                 Assert.Equal(row + 1, table(0, row).Value)
             Next
@@ -61,11 +60,15 @@ Public Class ProgramTests
 
             ClickCell(table, form.ColumnStereo.Index, 2, -5)
             Assert.Equal(True, table(form.ColumnStereo.Index, 2).Value)
-            ClickCell(table, form.ColumnSlot.Index, 3, -3)
-            Assert.Equal(3, OpenSlotForm().ChanIndex)
+            ClickCell(table, form.ColumnSlot.Index, 0, -3)
+            Assert.Equal("Channel 1", OpenSlotForm().LabelChannel.Text)
             SlotButton(OpenSlotForm(), 4).PerformClick()
             Pump()
-            Assert.Equal("5", table(form.ColumnSlot.Index, 3).Value)
+            Assert.Equal("5", table(form.ColumnSlot.Index, 0).Value)
+            ClickCell(table, form.ColumnSlot.Index, 15, -3)
+            Assert.Equal("Channel 16", OpenSlotForm().LabelChannel.Text)
+            SlotButton(OpenSlotForm(), 0).PerformClick()
+            Pump()
         Finally
             form.Dispose()
         End Try
