@@ -26,7 +26,7 @@ Public Class DGV_AudioInSlotSelectionComboBoxCell
 
   ' This bitmap is used to render the selection cell.
   <ThreadStatic()> _
-  Private renderingBitmap As Bitmap
+  Private Shared renderingBitmap As Bitmap
 
 #End Region
 
@@ -57,11 +57,12 @@ Public Class DGV_AudioInSlotSelectionComboBoxCell
 
   Public Sub New()
     ' Paint and the DeviceResources setter both dereference these two fields, so they must exist
-    ' before either runs.
+    ' before either runs. Every cell on the thread shares them; a grid that is disposed takes the
+    ' combo box with it, so the next cell makes another.
     If (renderingBitmap Is Nothing) Then
       renderingBitmap = New Bitmap(defaultRenderingBitmapWidth, defaultRenderingBitmapHeight)
     End If
-    If (paintingSlotSelectionComboBox Is Nothing) Then
+    If (paintingSlotSelectionComboBox Is Nothing OrElse paintingSlotSelectionComboBox.IsDisposed) Then
       paintingSlotSelectionComboBox = New AudioInSlotSelectionComboBox
       paintingSlotSelectionComboBox.BorderStyle = BorderStyle.None
     End If
@@ -108,8 +109,9 @@ Public Class DGV_AudioInSlotSelectionComboBoxCell
     ' over.
     dataGridViewCell = DirectCast(MyBase.Clone(), DGV_AudioInSlotSelectionComboBoxCell)
     If dataGridViewCell IsNot Nothing Then
-      ' Ensure that the device resources are copied.
+      ' Ensure that the device resources and the channel are copied.
       dataGridViewCell.DeviceResources = Me.DeviceResources
+      dataGridViewCell.ChannelIndex = Me.ChannelIndex
     End If
     Return dataGridViewCell
   End Function
@@ -166,7 +168,7 @@ Public Class DGV_AudioInSlotSelectionComboBoxCell
 #Region "Custome Painting"
 
   <ThreadStatic()> _
-  Private paintingSlotSelectionComboBox As AudioInSlotSelectionComboBox
+  Private Shared paintingSlotSelectionComboBox As AudioInSlotSelectionComboBox
   Protected Overloads Overrides Sub Paint(ByVal graphics As Graphics, ByVal clipBounds As Rectangle, ByVal cellBounds As Rectangle, ByVal rowIndex As Integer, ByVal cellState As DataGridViewElementStates, ByVal value As Object,
      ByVal formattedValue As Object, ByVal errorText As String, ByVal cellStyle As DataGridViewCellStyle, ByVal advancedBorderStyle As DataGridViewAdvancedBorderStyle, ByVal paintParts As DataGridViewPaintParts)
     Dim dgvLocal As DataGridView = Me.DataGridView
@@ -238,7 +240,7 @@ Public Class DGV_AudioInSlotSelectionComboBoxCell
 
       paintingSlotSelectionComboBox.ChannelIndex = Me.ChannelIndex
       paintingSlotSelectionComboBox.ForeColor = cellStyle.ForeColor
-      If Not Me.DataGridView.Rows(Me.RowIndex).Selected Then
+      If Not Me.DataGridView.Rows(rowIndex).Selected Then
         paintingSlotSelectionComboBox.BackColor = cellStyle.BackColor
       Else
         paintingSlotSelectionComboBox.BackColor = cellStyle.SelectionBackColor

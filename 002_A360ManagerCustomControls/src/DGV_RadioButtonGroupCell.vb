@@ -24,11 +24,11 @@ Public Class DGV_RadioButtonGroupCell
     Private Const defaultRenderingBitmapWidth As Integer = 40
     Private Const defaultRenderingBitmapHeight As Integer = 20
     <ThreadStatic()> _
-    Private renderingBitmap As Bitmap
+    Private Shared renderingBitmap As Bitmap
     <ThreadStatic()> _
-    Private RadioButtonMono As RadioButton
+    Private Shared RadioButtonMono As RadioButton
     <ThreadStatic()> _
-    Private RadioButtonStereo As RadioButton
+    Private Shared RadioButtonStereo As RadioButton
 
 
 #End Region
@@ -81,17 +81,19 @@ Public Class DGV_RadioButtonGroupCell
             renderingBitmap = New Bitmap(defaultRenderingBitmapWidth, defaultRenderingBitmapHeight)
         End If
 
-        'create two new RadioButtons
-        RadioButtonMono = New RadioButton()
-        ' Size and location set here are replaced on every Paint.
-        RadioButtonMono.Text = "Mono"
-        RadioButtonMono.Size = New System.Drawing.Size(70, 17)
-        RadioButtonMono.Location = New System.Drawing.Point(3, 2)
+        'create two new RadioButtons, shared by every cell on the thread until a disposed grid takes them
+        If RadioButtonMono Is Nothing OrElse RadioButtonMono.IsDisposed Then
+            RadioButtonMono = New RadioButton()
+            ' Size and location set here are replaced on every Paint.
+            RadioButtonMono.Text = "Mono"
+            RadioButtonMono.Size = New System.Drawing.Size(70, 17)
+            RadioButtonMono.Location = New System.Drawing.Point(3, 2)
 
-        RadioButtonStereo = New RadioButton()
-        RadioButtonStereo.Text = "Stereo"
-        RadioButtonStereo.Size = New System.Drawing.Size(70, 17)
-        RadioButtonStereo.Location = New System.Drawing.Point(78, 2)
+            RadioButtonStereo = New RadioButton()
+            RadioButtonStereo.Text = "Stereo"
+            RadioButtonStereo.Size = New System.Drawing.Size(70, 17)
+            RadioButtonStereo.Location = New System.Drawing.Point(78, 2)
+        End If
 
     End Sub
 #End Region
@@ -224,8 +226,9 @@ Public Class DGV_RadioButtonGroupCell
 
         ' Splits the leftover width into three equal gaps around the two buttons, each counted
         ' 6 pixels narrower. E.g. width 150: 50 - 32 = 18, so Mono sits at 18 and Stereo at 2
-        ' * 18 + 46 = 82, leaving 18 on the right. CInt rounds each term separately.
-        Dim centerInBetween As Integer = CInt(dataGridViewRect.Width / 3) - CInt(((RadioButtonMono.Width - 6) + ((RadioButtonStereo.Width) - 6)) / 3)
+        ' * 18 + 46 = 82, leaving 18 on the right. CInt rounds each term separately. Below width
+        ' 96 there is no gap, and Mono sits at 0.
+        Dim centerInBetween As Integer = Math.Max(0, CInt(dataGridViewRect.Width / 3) - CInt(((RadioButtonMono.Width - 6) + ((RadioButtonStereo.Width) - 6)) / 3))
         Dim rightPosition As Integer = (2 * centerInBetween) + (RadioButtonMono.Width - 6)
         ' Source and destination share the same X offset, so each button lands where it was
         ' drawn in the bitmap.
@@ -287,10 +290,10 @@ Public Class DGV_RadioButtonGroupCell
         ByVal context As DataGridViewDataErrorContexts) As Object
 
 
-        ' Null becomes False, so an unbound or new row paints as Mono instead of failing in
-        ' Paint.
+        ' Null or database null becomes False, so an unbound or new row paints as Mono instead of
+        ' failing in Paint.
         Dim isEnabled As Object = value
-        If isEnabled Is Nothing Then
+        If isEnabled Is Nothing OrElse IsDBNull(isEnabled) Then
             isEnabled = False
         End If
 
@@ -302,7 +305,7 @@ Public Class DGV_RadioButtonGroupCell
     Protected Overrides Sub OnMouseClick(ByVal e As DataGridViewCellMouseEventArgs)
         MyBase.OnMouseClick(e)
 
-        If e.Button = MouseButtons.Left AndAlso Not Me.DataGridView Is Nothing AndAlso Not Me.DataGridView.CurrentCell Is Nothing Then
+        If e.Button = MouseButtons.Left AndAlso Not Me.DataGridView Is Nothing AndAlso Not Me.DataGridView.CurrentCell Is Nothing AndAlso Me.Enabled Then
             Dim control As Boolean
             ' e.Location is relative to the cell, matching the Stereo X that Paint sets.
             Dim p As Point = e.Location
@@ -323,12 +326,12 @@ Public Class DGV_RadioButtonGroupCell
     End Sub
     'This method occurrs when the cell has focus and a key is pressed
     Protected Overrides Sub OnKeyUp(ByVal e As KeyEventArgs, ByVal rowIndex As Integer)
-        ' Space toggles the current cell; a null value converts to False, so the first press
-        ' gives Stereo.
+        ' Space toggles the current cell unless it is disabled or read-only; a null or database
+        ' null value counts as False, so the first press gives Stereo.
         If (e.KeyCode = Keys.Space) Then
             e.Handled = True
-            If (Not DataGridView Is Nothing AndAlso Not DataGridView.CurrentCell Is Nothing) Then
-                Me.DataGridView.CurrentCell.Value = Not CType(DataGridView.CurrentCell.Value, Boolean)
+            If (Not DataGridView Is Nothing AndAlso Not DataGridView.CurrentCell Is Nothing AndAlso Me.Enabled) Then
+                Me.DataGridView.CurrentCell.Value = Not (Not IsDBNull(DataGridView.CurrentCell.Value) AndAlso CType(DataGridView.CurrentCell.Value, Boolean))
             End If
         ElseIf (e.KeyCode = Keys.Enter) Then
             e.Handled = True

@@ -58,9 +58,8 @@ Public Class DGV_RadioButtonGroupColumn
 
             If row >= 0 AndAlso row < rowCount Then
 
-                ' SharedRow reads the row without unsharing it, which keeps memory low for
-                ' large grids.
-                Dim dataGridViewRow As DataGridViewRow = dataGridViewRows.SharedRow(row)
+                ' The row is unshared, so that only this row's cell changes.
+                Dim dataGridViewRow As DataGridViewRow = dataGridViewRows(row)
                 checkBoxCell = TryCast(dataGridViewRow.Cells(Index), DGV_RadioButtonGroupCell)
                 If checkBoxCell IsNot Nothing Then
                     checkBoxCell.Enabled = value

@@ -57,6 +57,9 @@ Public Class ProgramTests
             Next
             Assert.Equal(8, form.DataGridViewPresetNames.RowCount)
             Assert.Equal(4, form.DataGridViewGroupNames.RowCount)
+            ' All rows paint through one off-screen slot box and one pair of radio buttons.
+            Assert.Single(table.Controls.OfType(Of AudioInSlotSelectionComboBox)())
+            Assert.Equal(2, table.Controls.OfType(Of RadioButton)().Count())
 
             ClickCell(table, form.ColumnStereo.Index, 2, -5)
             Assert.Equal(True, table(form.ColumnStereo.Index, 2).Value)

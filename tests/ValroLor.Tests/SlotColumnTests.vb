@@ -1,15 +1,17 @@
 Public Class SlotColumnTests
 
     <Fact>
-    Public Sub DeviceResourcesReachTheTemplateAndItsClonesAndOnlySlotCellsMayBeTheTemplate()
+    Public Sub DeviceResourcesAndChannelReachTheTemplatesClonesAndOnlySlotCellsMayBeTheTemplate()
         Dim column As New DGV_AudioInSlotSelectionComboBoxColumn
         Dim resources As New DeviceResources
         column.DeviceResources = resources
         Assert.Same(resources, DirectCast(column.CellTemplate, DGV_AudioInSlotSelectionComboBoxCell).DeviceResources)
         Dim grid As New DataGridView With {.AllowUserToAddRows = False}
         grid.Columns.Add(column)
+        DirectCast(column.CellTemplate, DGV_AudioInSlotSelectionComboBoxCell).ChannelIndex = 3
         grid.Rows.Add("- -")
         Assert.Same(resources, DirectCast(grid(0, 0), DGV_AudioInSlotSelectionComboBoxCell).DeviceResources)
+        Assert.Equal(3, DirectCast(grid(0, 0), DGV_AudioInSlotSelectionComboBoxCell).ChannelIndex)
 
         Dim template As DataGridViewCell = column.CellTemplate
         Assert.Throws(Of InvalidCastException)(Sub() column.CellTemplate = New DataGridViewTextBoxCell)
