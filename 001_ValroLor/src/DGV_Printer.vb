@@ -190,7 +190,7 @@ Public Class DGV_Printer
         Dim currFont As Font
         Dim currColWidth As Single
         Dim alignLeft As StringFormat
-        Dim alignRight As StringFormat
+        Dim alignCenter As StringFormat
         Dim tableHeight As Single
         Dim currText As String
 
@@ -204,15 +204,15 @@ Public Class DGV_Printer
         Dim tableWidth As Single = (Me.pageWidth - Me.leftMargin - Me.rightMargin)
         Dim leftPos As Single = Me.leftMargin
         alignLeft = New StringFormat
-        alignRight = New StringFormat
+        alignCenter = New StringFormat
 
         'Print the table it's self
         If colCount > 3 Then colCount = 3 'Channel, Group, and Surround
 
         alignLeft.Alignment = StringAlignment.Near
         alignLeft.LineAlignment = StringAlignment.Center
-        alignRight.Alignment = StringAlignment.Center
-        alignRight.LineAlignment = StringAlignment.Center
+        alignCenter.Alignment = StringAlignment.Center
+        alignCenter.LineAlignment = StringAlignment.Center
 
         tableHeight = Me.currY
 
@@ -266,7 +266,7 @@ Public Class DGV_Printer
                         strFormat = alignLeft
                         currText = " " & CurrDGV.Item(ColIdx, RowIdx - 1).EditedFormattedValue.ToString()
                     Else
-                        strFormat = alignRight
+                        strFormat = alignCenter
                         If ColIdx = 0 Then
                             currFont = Me.headerFont
                         Else
@@ -288,7 +288,7 @@ Public Class DGV_Printer
                 Else
 
                     currFont = Me.headerFont
-                    strFormat = alignRight
+                    strFormat = alignCenter
                     currText = CurrDGV.Columns(ColIdx).HeaderText
 
                 End If

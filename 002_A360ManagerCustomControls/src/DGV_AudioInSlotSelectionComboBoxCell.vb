@@ -202,14 +202,14 @@ Public Class DGV_AudioInSlotSelectionComboBoxCell
                                   DataGridViewPaintParts.ContentForeground) Then
 
       Dim slotSelected As Boolean
-      Dim cellForeColor As Color
+      Dim cellBackColor As Color
       ' Right and bottom border widths come off the box. For example, a 60x22 cell with 1-pixel
       ' borders gives a 59x21 box.
-      Dim paintBounds As Rectangle = BorderWidths(advancedBorderStyle)
+      Dim borderWidths As Rectangle = Me.BorderWidths(advancedBorderStyle)
 
       Dim boxBounds As Rectangle = cellBounds
-      boxBounds.Width -= paintBounds.Right
-      boxBounds.Height -= paintBounds.Bottom
+      boxBounds.Width -= borderWidths.Right
+      boxBounds.Height -= borderWidths.Bottom
 
       ' Adjust for padding
       If Not cellStyle.Padding = Padding.Empty Then
@@ -257,19 +257,19 @@ Public Class DGV_AudioInSlotSelectionComboBoxCell
       ' The selection colour applies only when the cell is selected and the SelectionBackground
       ' part is being painted.
       If PartPainted(paintParts, DataGridViewPaintParts.SelectionBackground) And slotSelected Then
-        cellForeColor = cellStyle.SelectionBackColor
+        cellBackColor = cellStyle.SelectionBackColor
       Else
-        cellForeColor = cellStyle.BackColor
+        cellBackColor = cellStyle.BackColor
       End If
       If PartPainted(paintParts, DataGridViewPaintParts.Background) Then
         ' The bitmap is drawn over the cell, so alpha is forced to 255. For example,
         ' (128,200,200,200) becomes (255,200,200,200).
-        If cellForeColor.A < 255 Then
+        If cellBackColor.A < 255 Then
           '/* The DataGridView will composite the color if it is not opaque. */
-          cellForeColor = Color.FromArgb(255, cellForeColor)
+          cellBackColor = Color.FromArgb(255, cellBackColor)
         End If
         ' When the Background part is painted, this replaces the row-based back colour set above.
-        paintingSlotSelectionComboBox.BackColor = cellForeColor
+        paintingSlotSelectionComboBox.BackColor = cellBackColor
       End If
 
       ' Get adjusted bounds

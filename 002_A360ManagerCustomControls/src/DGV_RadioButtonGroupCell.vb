@@ -306,20 +306,20 @@ Public Class DGV_RadioButtonGroupCell
         MyBase.OnMouseClick(e)
 
         If e.Button = MouseButtons.Left AndAlso Not Me.DataGridView Is Nothing AndAlso Not Me.DataGridView.CurrentCell Is Nothing AndAlso Me.Enabled Then
-            Dim control As Boolean
+            Dim stereo As Boolean
             ' e.Location is relative to the cell, matching the Stereo X that Paint sets.
             Dim p As Point = e.Location
             'If the click is 'after' with opposed to the center of the two options
             If p.X >= Me.RadioButtonStereo.Location.X + 2 Then
                 'Change the state of this cell i.e. Stereo
-                control = True
+                stereo = True
             Else
                 'Change the state of the cell i.e. Mono
-                control = False
+                stereo = False
             End If
             ' Setting Value directly skips edit mode; the grid raises CellValueChanged as for
             ' any value change.
-            Me.DataGridView.Item(e.ColumnIndex, e.RowIndex).Value = control
+            Me.DataGridView.Item(e.ColumnIndex, e.RowIndex).Value = stereo
 
         End If
 

@@ -25,17 +25,17 @@ Public Class DGV_RadioButtonGroupColumn
         End Get
         Set(ByVal value As DataGridViewCell)
             ' Ensure that the cell used for the template is a DGV_RadioButtonGroupCell.
-            Dim checkBoxCell As DGV_RadioButtonGroupCell = TryCast(value, DGV_RadioButtonGroupCell)
+            Dim radioButtonGroupCell As DGV_RadioButtonGroupCell = TryCast(value, DGV_RadioButtonGroupCell)
             ' Nothing is let through so the template can be cleared; any other cell type
             ' throws.
-            If (Not value Is Nothing And checkBoxCell Is Nothing) Then
+            If (Not value Is Nothing And radioButtonGroupCell Is Nothing) Then
                 Throw New InvalidCastException("Value provided for CellTemplate must be of type DataGridViewCheckBoxElements.DataGridViewCheckBoxCell or derive from it.")
             End If
             MyBase.CellTemplate = value
         End Set
     End Property
 
-    Private ReadOnly Property CheckBoxCellTemplate() As DGV_RadioButtonGroupCell
+    Private ReadOnly Property RadioButtonGroupCellTemplate() As DGV_RadioButtonGroupCell
         Get
             Return TryCast(CellTemplate, DGV_RadioButtonGroupCell)
         End Get
@@ -50,7 +50,7 @@ Public Class DGV_RadioButtonGroupColumn
     ''' </summary>
     Public Sub SetEnabled(ByVal row As Integer, ByVal value As Boolean)
         Dim dgv As DataGridView = DataGridView
-        Dim checkBoxCell As DGV_RadioButtonGroupCell
+        Dim radioButtonGroupCell As DGV_RadioButtonGroupCell
 
         If dgv IsNot Nothing Then
             Dim dataGridViewRows As DataGridViewRowCollection = DataGridView.Rows
@@ -60,9 +60,9 @@ Public Class DGV_RadioButtonGroupColumn
 
                 ' The row is unshared, so that only this row's cell changes.
                 Dim dataGridViewRow As DataGridViewRow = dataGridViewRows(row)
-                checkBoxCell = TryCast(dataGridViewRow.Cells(Index), DGV_RadioButtonGroupCell)
-                If checkBoxCell IsNot Nothing Then
-                    checkBoxCell.Enabled = value
+                radioButtonGroupCell = TryCast(dataGridViewRow.Cells(Index), DGV_RadioButtonGroupCell)
+                If radioButtonGroupCell IsNot Nothing Then
+                    radioButtonGroupCell.Enabled = value
                 End If
 
 
