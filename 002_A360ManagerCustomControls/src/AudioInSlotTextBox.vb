@@ -92,8 +92,7 @@ Public Class AudioInSlotTextBox
   Private Function HandleKeyPress(ByVal keyVal As Keys) As Boolean
     Dim retVal As Boolean = False
 
-    Dim tVal As Integer
-    Dim bVal As Integer
+    Dim shownSlotId As Integer
 
    Select Case keyVal
       Case Keys.Enter
@@ -102,12 +101,12 @@ Public Class AudioInSlotTextBox
       Case Keys.Up  'VK_UP
         ' Stepping up from MAX gives the invalid marker. Stepping up from any other invalid value,
         ' the marker included, gives MIN. So the cycle is 0 … 63, none, 0.
-        tVal = Parser.ParseAudioSlotIdText(Me.Text)
-        If Limits.IsSlotIdValid(tVal + 1) Then
+        shownSlotId = Parser.ParseAudioSlotIdText(Me.Text)
+        If Limits.IsSlotIdValid(shownSlotId + 1) Then
           ' Only Text changes here. SlotId stays as it was until Enter calls CommitText.
-          Me.Text = Formatter.FormatAudioSlotIdAsDigitText(tVal + 1)
+          Me.Text = Formatter.FormatAudioSlotIdAsDigitText(shownSlotId + 1)
         Else
-          If tVal = MAX_AUDIO_SLOT_VALUE Then
+          If shownSlotId = MAX_AUDIO_SLOT_VALUE Then
             Me.Text = Formatter.FormatAudioSlotIdAsDigitText(INVALID_AUDIO_SLOT_VALUE)
           Else
             Me.Text = Formatter.FormatAudioSlotIdAsDigitText(MIN_AUDIO_SLOT_VALUE)
@@ -118,11 +117,11 @@ Public Class AudioInSlotTextBox
       Case Keys.Down  'VK_DOWN
         ' Mirror of the Up case: MIN steps down to the invalid marker, and the marker steps down
         ' to MAX.
-        bVal = Parser.ParseAudioSlotIdText(Me.Text)
-        If Limits.IsSlotIdValid(bVal - 1) Then
-          Me.Text = Formatter.FormatAudioSlotIdAsDigitText(bVal - 1)
+        shownSlotId = Parser.ParseAudioSlotIdText(Me.Text)
+        If Limits.IsSlotIdValid(shownSlotId - 1) Then
+          Me.Text = Formatter.FormatAudioSlotIdAsDigitText(shownSlotId - 1)
         Else
-          If bVal = MIN_AUDIO_SLOT_VALUE Then
+          If shownSlotId = MIN_AUDIO_SLOT_VALUE Then
             Me.Text = Formatter.FormatAudioSlotIdAsDigitText(INVALID_AUDIO_SLOT_VALUE)
           Else
             Me.Text = Formatter.FormatAudioSlotIdAsDigitText(MAX_AUDIO_SLOT_VALUE)

@@ -31,44 +31,44 @@ Public Class DGV_AudioInSlotSelectionComboBoxControl
         Return True
       Case Keys.Right
         ' if forward selection is not at text end, eat the Right keystroke
-        Dim dTextbox As System.Windows.Forms.TextBox = DirectCast(Me.Controls.Item(1), System.Windows.Forms.TextBox)
-        If Not dTextbox Is Nothing Then
+        Dim slotTextBox As System.Windows.Forms.TextBox = DirectCast(Me.Controls.Item(1), System.Windows.Forms.TextBox)
+        If Not slotTextBox Is Nothing Then
           ' Right goes to the grid only when nothing is selected and the caret is at the text end
           ' (text start in right-to-left layout). For example, "12" with the caret at 2 moves to
           ' the next cell.
-          If (Me.RightToLeft = Windows.Forms.RightToLeft.No And Not (dTextbox.SelectionLength() = 0 And dTextbox.SelectionStart() = dTextbox.Text.Length))  _
-              Or (Me.RightToLeft = Windows.Forms.RightToLeft.Yes And Not (dTextbox.SelectionLength() = 0 And dTextbox.SelectionStart() = 0)) Then
+          If (Me.RightToLeft = Windows.Forms.RightToLeft.No And Not (slotTextBox.SelectionLength() = 0 And slotTextBox.SelectionStart() = slotTextBox.Text.Length))  _
+              Or (Me.RightToLeft = Windows.Forms.RightToLeft.Yes And Not (slotTextBox.SelectionLength() = 0 And slotTextBox.SelectionStart() = 0)) Then
             Return True
           End If
         End If
         Exit Select
       Case Keys.Left
         ' if backward selection is not at text start, eat the Left keystroke
-        Dim bTextbox As System.Windows.Forms.TextBox = DirectCast(Me.Controls.Item(1), System.Windows.Forms.TextBox)
-        If Not bTextbox Is Nothing Then
-          If (Me.RightToLeft = Windows.Forms.RightToLeft.No And Not (bTextbox.SelectionLength() = 0 And bTextbox.SelectionStart() = 0)) _
-              Or (Me.RightToLeft = Windows.Forms.RightToLeft.Yes And Not (bTextbox.SelectionLength() = 0 And bTextbox.SelectionStart() = bTextbox.Text.Length)) Then
+        Dim slotTextBox As System.Windows.Forms.TextBox = DirectCast(Me.Controls.Item(1), System.Windows.Forms.TextBox)
+        If Not slotTextBox Is Nothing Then
+          If (Me.RightToLeft = Windows.Forms.RightToLeft.No And Not (slotTextBox.SelectionLength() = 0 And slotTextBox.SelectionStart() = 0)) _
+              Or (Me.RightToLeft = Windows.Forms.RightToLeft.Yes And Not (slotTextBox.SelectionLength() = 0 And slotTextBox.SelectionStart() = slotTextBox.Text.Length)) Then
             Return True
           End If
         End If
         Exit Select
       Case Keys.Home, Keys.End
         ' eat Home and End keystrokes unless at entirely selected
-        Dim lrTextbox As System.Windows.Forms.TextBox = DirectCast(Me.Controls.Item(1), System.Windows.Forms.TextBox)
-        If Not lrTextbox Is Nothing Then
+        Dim slotTextBox As System.Windows.Forms.TextBox = DirectCast(Me.Controls.Item(1), System.Windows.Forms.TextBox)
+        If Not slotTextBox Is Nothing Then
           ' Kept unless the whole text is selected. Empty text counts as fully selected, so the
           ' key passes to the grid.
-          If lrTextbox.SelectionLength() <> lrTextbox.Text.Length Then
+          If slotTextBox.SelectionLength() <> slotTextBox.Text.Length Then
             Return True
           End If
         End If
         Exit Select
       Case Keys.Delete
         ' eat Delete keystroke unless combobox is empty or entirely selected
-        Dim delTextbox As System.Windows.Forms.TextBox = DirectCast(Me.Controls.Item(1), System.Windows.Forms.TextBox)
-        If Not delTextbox Is Nothing Then
+        Dim slotTextBox As System.Windows.Forms.TextBox = DirectCast(Me.Controls.Item(1), System.Windows.Forms.TextBox)
+        If Not slotTextBox Is Nothing Then
           ' Kept whenever text is selected or a character follows the caret.
-          If delTextbox.SelectionLength() > 0 Or delTextbox.SelectionStart() < delTextbox.Text.Length Then
+          If slotTextBox.SelectionLength() > 0 Or slotTextBox.SelectionStart() < slotTextBox.Text.Length Then
             Return True
           End If
         End If
