@@ -78,7 +78,6 @@ Public Class AudioInSlotSelectionForm
 
             ' Each id from 0 to MAX_AUDIO_SLOT_VALUE needs a button in the panel.
             For i As Integer = 0 To Constants.MAX_AUDIO_SLOT_VALUE
-                Dim slotInfo As New A360ManagerDataStore.SlotInfo With {.Value = "hello"}
                 _slotSelectButtons.Item(i).SlotInUse = False
                 _slotSelectButtons.Item(i).SlotOwnerDescription = "QZX FIX!"
             Next

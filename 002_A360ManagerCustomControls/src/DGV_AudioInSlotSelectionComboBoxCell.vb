@@ -274,11 +274,10 @@ Public Class DGV_AudioInSlotSelectionComboBoxCell
 
       ' Get adjusted bounds
       Dim bmpBounds As New Rectangle(0, 0, boxBounds.Width, boxBounds.Height)
-      Dim expandedClipRectangle As Rectangle = bmpBounds
 
       ' Skipped when borders or padding leave no positive area to draw.
-      If expandedClipRectangle.Width > 0 And expandedClipRectangle.Height > 0 Then
-        paintingSlotSelectionComboBox.DrawToBitmap(renderingBitmap, expandedClipRectangle)
+      If bmpBounds.Width > 0 And bmpBounds.Height > 0 Then
+        paintingSlotSelectionComboBox.DrawToBitmap(renderingBitmap, bmpBounds)
         graphics.DrawImage(renderingBitmap, New Rectangle(boxBounds.Location, boxBounds.Size), bmpBounds, GraphicsUnit.Pixel)
       End If
 
@@ -394,13 +393,9 @@ Public Class DGV_AudioInSlotSelectionComboBoxCell
 
       Me.DataGridView.BeginEdit(True)
 
-      Dim thePoint As Point
-      thePoint = e.Location
-
-
       ' e.Location is cell-relative, and the painting combo is sized to the cell's box. So the
       ' fly-out button's X there stands in for where the button appears in the cell.
-      If thePoint.X > paintingSlotSelectionComboBox._FlyOutButton.Location.X Then
+      If e.Location.X > paintingSlotSelectionComboBox._FlyOutButton.Location.X Then
         DirectCast(Me.DataGridView.EditingControl, AudioInSlotSelectionComboBox).IsDropDownOpen = True
       End If
     End If
@@ -423,7 +418,7 @@ Public Class DGV_AudioInSlotSelectionComboBoxCell
       ' Repaints only when the cell is attached to a grid at a real row and column. Shared cells
       ' with index -1 are skipped.
       If (Me.DataGridView IsNot Nothing) AndAlso (Me.RowIndex > -1) AndAlso Me.ColumnIndex > -1 Then
-        Me.DataGridView.InvalidateCell(CType(Me, DataGridViewCell))
+        Me.DataGridView.InvalidateCell(Me)
       End If
     End If
   End Sub

@@ -100,10 +100,7 @@ Public Class DGV_RadioButtonGroupCell
 
 #Region "Methods"
     Public Overrides Function Clone() As Object
-
-        Dim dataGridViewCell As DGV_RadioButtonGroupCell = DirectCast(MyBase.Clone(), DGV_RadioButtonGroupCell)
-
-        Return dataGridViewCell
+        Return MyBase.Clone()
     End Function
 
 
@@ -308,9 +305,8 @@ Public Class DGV_RadioButtonGroupCell
         If e.Button = MouseButtons.Left AndAlso Not Me.DataGridView Is Nothing AndAlso Not Me.DataGridView.CurrentCell Is Nothing AndAlso Me.Enabled Then
             Dim stereo As Boolean
             ' e.Location is relative to the cell, matching the Stereo X that Paint sets.
-            Dim p As Point = e.Location
             'If the click is 'after' with opposed to the center of the two options
-            If p.X >= Me.RadioButtonStereo.Location.X + 2 Then
+            If e.Location.X >= RadioButtonStereo.Location.X + 2 Then
                 'Change the state of this cell i.e. Stereo
                 stereo = True
             Else

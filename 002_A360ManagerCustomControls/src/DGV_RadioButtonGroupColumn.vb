@@ -49,10 +49,9 @@ Public Class DGV_RadioButtonGroupColumn
     ''' Rows outside the grid, and a column not yet added to a grid, are silently ignored.
     ''' </summary>
     Public Sub SetEnabled(ByVal row As Integer, ByVal value As Boolean)
-        Dim dgv As DataGridView = DataGridView
         Dim radioButtonGroupCell As DGV_RadioButtonGroupCell
 
-        If dgv IsNot Nothing Then
+        If DataGridView IsNot Nothing Then
             Dim dataGridViewRows As DataGridViewRowCollection = DataGridView.Rows
             Dim rowCount As Integer = dataGridViewRows.Count
 
